@@ -277,16 +277,8 @@ Partial Class Create_A_Snippet
         Me.PerformLayout()
 
     End Sub
-    Public WithEvents txtTitle As System.Windows.Forms.TextBox
-    Public WithEvents rtbsc As System.Windows.Forms.RichTextBox
     Protected WithEvents btnCreate As System.Windows.Forms.Button
-    Public WithEvents txtformat As System.Windows.Forms.TextBox
-    Public WithEvents txtShortcut As System.Windows.Forms.TextBox
-    Public WithEvents txtAuthor As System.Windows.Forms.TextBox
-    Public WithEvents cbLanguage As System.Windows.Forms.ComboBox
-    Public WithEvents txtDiscription As System.Windows.Forms.TextBox
     Public WithEvents lblAdditional As System.Windows.Forms.Label
-    Public WithEvents txtAssembly As System.Windows.Forms.TextBox
     Protected WithEvents btnClose As System.Windows.Forms.Button
     Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Public WithEvents lblLoc As System.Windows.Forms.Label

@@ -380,4 +380,12 @@ Partial Public Class Create_A_Snippet
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents btnImports As System.Windows.Forms.Button
+    Public WithEvents txtTitle As System.Windows.Forms.TextBox
+    Public WithEvents rtbsc As System.Windows.Forms.RichTextBox
+    Public WithEvents txtformat As System.Windows.Forms.TextBox
+    Public WithEvents txtShortcut As System.Windows.Forms.TextBox
+    Public WithEvents txtAuthor As System.Windows.Forms.TextBox
+    Public WithEvents cbLanguage As System.Windows.Forms.ComboBox
+    Public WithEvents txtDiscription As System.Windows.Forms.TextBox
+    Public WithEvents txtAssembly As System.Windows.Forms.TextBox
 End Class
