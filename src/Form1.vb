@@ -7,7 +7,7 @@ Imports System.xml.Serialization
 ''' Namespace makes every child element inherit the snippet schema namespace, so the file loads as a
 ''' Visual Studio snippet.
 ''' </summary>
-<XmlRoot("CodeSnippets", DataType:="http://schemas.microsoft.com/VisualStudio/2005/CodeSnippet", Namespace:="http://schemas.microsoft.com/VisualStudio/2005/CodeSnippet", IsNullable:=False)> _
+<XmlRoot("CodeSnippets", Namespace:="http://schemas.microsoft.com/VisualStudio/2005/CodeSnippet", IsNullable:=False)> _
 Public Class Codesnippets
 
     'Declarations
